@@ -23,21 +23,17 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The Handles clause, not the method name, decides which button runs this: Button4_Click_1
-    ''' serves Barney. If a button is renamed, the Handles clause must be renamed with it, or the
-    ''' button stops responding.
+    ''' The Handles clause, not the method name, decides which button runs this. If a button is
+    ''' renamed, the Handles clause must be renamed with it, or the button stops responding.
     ''' </summary>
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Barney.Click
+    Private Sub Barney_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Barney.Click
         ' Process.Start returns as soon as the browser has been asked to open the page, so the
         ' launcher stays usable. If no program is registered for http links, it throws, and
         ' nothing in this handler catches that.
         System.Diagnostics.Process.Start("http://www.barney.com/usa/")
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is wired to AngelinaBallerina.
-    ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AngelinaBallerina.Click
+    Private Sub AngelinaBallerina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AngelinaBallerina.Click
         System.Diagnostics.Process.Start("http://www.angelinaballerina.com/usa/home.html")
     End Sub
 
@@ -46,17 +42,11 @@ Public Class Form1
         System.Diagnostics.Process.Start("http://www.kidsmivobex.com")
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is wired to Backyardigans.
-    ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Backyardigans.Click
+    Private Sub Backyardigans_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Backyardigans.Click
         System.Diagnostics.Process.Start("http://www.nickjr.com/playtime/shows/backyardigans/index.jhtml")
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is wired to Batman.
-    ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Batman.Click
+    Private Sub Batman_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Batman.Click
         System.Diagnostics.Process.Start("http://kids.aol.com/games/online-games/batman-game")
     End Sub
 
